@@ -11,9 +11,8 @@ Module Program
     Public Sub trianglePattern()
         For i As Integer = 1 To 6
             For j As Integer = 1 To 6
-                ' Strict comparison prints i - 1 characters per row: row 1 stays empty, row 6 gets
-                ' five.
-                If i > j Then
+                ' Row i prints i characters: one in row 1, six in row 6.
+                If i >= j Then
                     Console.Write("@")
                 Else
                     ' Writes nothing, so rows stay left-aligned.
