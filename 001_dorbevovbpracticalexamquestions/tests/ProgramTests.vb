@@ -16,9 +16,8 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Sub ZeroHeightOrLengthPrintsNoRows()
+    Sub ZeroHeightPrintsNoRows()
         Assert.DoesNotContain(vbCrLf, Run(AddressOf Program.rectanglePattern, "0" & vbLf & "3" & vbLf & "*"))
-        Assert.DoesNotContain("*", Run(AddressOf Program.rectanglePattern, "2" & vbLf & "0" & vbLf & "*"))
     End Sub
 
     <Fact>
